@@ -1,0 +1,27 @@
+CREATE TABLE Manos (
+    man_ID INTEGER PRIMARY KEY,
+    man_Dealer TEXT NOT NULL DEFAULT '',
+    man_vul TEXT NOT NULL DEFAULT '',
+    man_N_P TEXT NOT NULL DEFAULT '', man_N_C TEXT NOT NULL DEFAULT '', man_N_D TEXT NOT NULL DEFAULT '', man_N_T TEXT NOT NULL DEFAULT '',
+    man_E_P TEXT NOT NULL DEFAULT '', man_E_C TEXT NOT NULL DEFAULT '', man_E_D TEXT NOT NULL DEFAULT '', man_E_T TEXT NOT NULL DEFAULT '',
+    man_S_P TEXT NOT NULL DEFAULT '', man_S_C TEXT NOT NULL DEFAULT '', man_S_D TEXT NOT NULL DEFAULT '', man_S_T TEXT NOT NULL DEFAULT '',
+    man_W_P TEXT NOT NULL DEFAULT '', man_W_C TEXT NOT NULL DEFAULT '', man_W_D TEXT NOT NULL DEFAULT '', man_W_T TEXT NOT NULL DEFAULT ''
+);
+
+CREATE TABLE Apelaciones (
+    ape_ID INTEGER PRIMARY KEY REFERENCES Manos (man_ID),
+    ape_Carteo TEXT NOT NULL DEFAULT '',
+    ape_Resultado TEXT NOT NULL DEFAULT '',
+    ape_Reclamo TEXT NOT NULL DEFAULT '',
+    ape_Fallo TEXT NOT NULL DEFAULT '',
+    ape_Apelacion TEXT NOT NULL DEFAULT '',
+    ape_Comentario TEXT NOT NULL DEFAULT '',
+    ape_Decision TEXT NOT NULL DEFAULT ''
+);
+
+CREATE TABLE Remates (
+    rem_Mano INTEGER NOT NULL REFERENCES Manos (man_ID),
+    rem_Orden INTEGER NOT NULL,
+    rem_Voz TEXT NOT NULL DEFAULT '',
+    PRIMARY KEY (rem_Mano, rem_Orden)
+);
