@@ -44,13 +44,13 @@ Public Class ape_Leer
 
         ds_Apelacion = obj_Apelaciones.PK(CLng(Request.Params(0)))
         With ds_Apelacion.Tables(0).Rows(0)
-            lit_Carteo.Text = .Item("ape_Carteo")
-            lit_Resultado.Text = .Item("ape_Resultado")
-            lit_Reclamo.Text = .Item("ape_Reclamo")
-            lit_Fallo.Text = .Item("ape_Fallo")
-            lit_Apelacion.Text = .Item("ape_Apelacion")
-            lit_Comentario.Text = .Item("ape_Comentario")
-            lit_Decision.Text = .Item("ape_Decision")
+            lit_Carteo.Text = Server.HtmlEncode(.Item("ape_Carteo"))
+            lit_Resultado.Text = Server.HtmlEncode(.Item("ape_Resultado"))
+            lit_Reclamo.Text = Server.HtmlEncode(.Item("ape_Reclamo"))
+            lit_Fallo.Text = Server.HtmlEncode(.Item("ape_Fallo"))
+            lit_Apelacion.Text = Server.HtmlEncode(.Item("ape_Apelacion"))
+            lit_Comentario.Text = Server.HtmlEncode(.Item("ape_Comentario"))
+            lit_Decision.Text = Server.HtmlEncode(.Item("ape_Decision"))
         End With
 
         obj_Remate.Leer(CLng(Request.Params(0)), tab_Remates, True, True)

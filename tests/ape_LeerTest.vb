@@ -67,7 +67,7 @@ Public Class ape_LeerTest
             Next
         Next
         For Each str_Texto As String In {"Carteo", "Resultado", "Reclamo", "Fallo", "Apelacion", "Comentario", "Decision"}
-            Assert.Contains("<p>" & str_Texto & "902</p>", str_Html)
+            Assert.Contains("<p>" & str_Texto & "902 5&lt;6 &amp; 7</p>", str_Html)
         Next
         Assert.Contains("<table id=""tab_Remates""><tr><th>N</th><th>E</th><th>S</th><th>W</th></tr>" &
                         "<tr><td></td><td>1C</td><td>1P</td><td>2C</td></tr><tr><td>2P</td><td>3C</td><td>Paso</td><td>4C</td></tr>" &
